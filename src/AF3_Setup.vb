@@ -355,4 +355,29 @@ Module AF3_Setup
             Next
         End With
     End Sub
+    ''' <summary>
+    ''' The key list BK becomes the codes of table D, and CB lists their texts (600 + code).
+    ''' </summary>
+    Public Sub ButtonArraySet(D() As Byte, ByRef BK() As Byte, CB As ComboBox)
+        BK = D
+        Forminit = True
+        CB.Items.Clear()
+        For Each K As Byte In D
+            CB.Items.Add(LS(LangCode, 600 + K))
+        Next
+        Forminit = False
+    End Sub
+    ''' <summary>
+    ''' The index in BKKK of the key code WW02(P), its code in KA. A code not in the list
+    ''' takes the default index DFindex, and its code is stored back.
+    ''' </summary>
+    Public Function KeyCodeIndex_Find(BKKK() As Byte, P As Integer, DFindex As Integer, ByRef KA As Byte) As Integer
+        Dim I As Integer = Array.IndexOf(BKKK, WW02(P))
+        If I < 0 Then
+            I = DFindex
+            WW02(P) = BKKK(I)
+        End If
+        KA = BKKK(I)
+        Return I
+    End Function
 End Module

@@ -1,5 +1,19 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class AFREC
     Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -1075,4 +1089,90 @@ Partial Class AFREC
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents OFD As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GBPlay As System.Windows.Forms.GroupBox
+    Friend WithEvents BNPlaynn As System.Windows.Forms.Button
+    Friend WithEvents LBNo As System.Windows.Forms.Label
+    Friend WithEvents lblCurrentTime As System.Windows.Forms.Label
+    Friend WithEvents BNSortPlaystop As System.Windows.Forms.Button
+    Friend WithEvents BNSortPlay As System.Windows.Forms.Button
+    Friend WithEvents BNsortStop As System.Windows.Forms.Button
+    Friend WithEvents TBPG As System.Windows.Forms.TrackBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GBSort As System.Windows.Forms.GroupBox
+    Friend WithEvents PanelSort As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents CBFlags As System.Windows.Forms.ComboBox
+    Friend WithEvents LBSortCH As System.Windows.Forms.Label
+    Friend WithEvents LBDestID As System.Windows.Forms.Label
+    Friend WithEvents LBSRCID As System.Windows.Forms.Label
+    Friend WithEvents CB呼叫类型 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CBSortCH As System.Windows.Forms.ComboBox
+    Friend WithEvents CBDestID As System.Windows.Forms.ComboBox
+    Friend WithEvents CBSRCID As System.Windows.Forms.ComboBox
+    Friend WithEvents CBDateStop As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CBDateStart As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CKALL As System.Windows.Forms.CheckBox
+    Friend WithEvents BNsortALL As System.Windows.Forms.Button
+    Friend WithEvents BNSaveFile As System.Windows.Forms.Button
+    Friend WithEvents BNopenfile As System.Windows.Forms.Button
+    Friend WithEvents BNDelAll As System.Windows.Forms.Button
+    Friend WithEvents CBcomlist As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents DGV As System.Windows.Forms.DataGridView
+    Friend WithEvents Column0 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnAlias As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSRCID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDestID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFlags As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnType As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDataSize As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSEG As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSector As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPlayTime As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ListREC As System.Windows.Forms.ListBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TBVolumn As System.Windows.Forms.TrackBar
+    Friend WithEvents CBDay As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents UPFileLineN As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BNFileWavPlay As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents BN分析 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents CKTX As System.Windows.Forms.CheckBox
+    Friend WithEvents BN查询 As System.Windows.Forms.Button
+    Friend WithEvents CKRX As System.Windows.Forms.CheckBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents CKTrsWAV As System.Windows.Forms.CheckBox
+    Friend WithEvents BNPlay As System.Windows.Forms.Button
+    Friend WithEvents BNPlayStop As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents CKfind As System.Windows.Forms.CheckBox
+    Friend WithEvents CKTrsPCM As System.Windows.Forms.CheckBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents CKDestID As System.Windows.Forms.CheckBox
+    Friend WithEvents CKSortCH As System.Windows.Forms.CheckBox
+    Friend WithEvents CKsrcID As System.Windows.Forms.CheckBox
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents BNListRECClear As System.Windows.Forms.Button
+    Friend WithEvents SFD As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents TmrPositionUpdate As System.Windows.Forms.Timer
+    Friend WithEvents CKLog As System.Windows.Forms.CheckBox
+    Friend WithEvents BNListClear As System.Windows.Forms.Button
+    Friend WithEvents BNDLcancel As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

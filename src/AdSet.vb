@@ -305,4 +305,15 @@ Module AdSet
         MCUDateR = MCUDateDF
 
     End Sub
+    ''' <summary>
+    ''' Fills the model list (MList, and column 0 of M) with the models of ModelnameList.
+    ''' </summary>
+    Sub ModelListLoad(ByRef M(,) As String)
+        MList.Clear()
+        For I As Integer = 0 To UBound(ModelnameList)
+            M(I, 0) = ModelnameList(I)
+            MList.Add(ModelnameList(I))
+        Next
+        MLLn = MList.Count
+    End Sub
 End Module

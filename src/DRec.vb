@@ -480,4 +480,16 @@ Module DRec
         Return Runcode
     End Function
 
+    ''' <summary>
+    ''' The Record page's log: while BL is set the line goes to ListREC, and to RunMess.dat while
+    ''' BLListRECsave is set; with T0 given, the time since T0 is added.
+    ''' </summary>
+    Public Sub DSTFFREC(BL As Boolean, BLrun As Boolean, S As String, T0 As Integer)
+        If Not BL Then Exit Sub
+        If T0 <> 0 Then S &= "  [" & CStr(My.Computer.Clock.TickCount - T0) & " ms]"
+        AFREC.ListREC.Items.Add(S)
+        AFREC.ListREC.SelectedIndex = AFREC.ListREC.Items.Count - 1
+        If BLListRECsave Then DSTFF(True, BLrun, S, 0)
+    End Sub
+
 End Module

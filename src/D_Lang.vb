@@ -309,8 +309,8 @@ Module D_Lang
             .lb延时时间.Text = LangStr(39)
             .LB更新密码请按Enter.Text = LangStr(522)
             .CKHighsensitivity.Text = LangStr(491)
-            ' Channel mode texts are set only when ModelTtype is 7.
-            If ModelTtype = 7 Then
+            ' Channel mode texts are set only when ModelType is 7.
+            If ModelType = 7 Then
                 .LB信道模式.Text = LangStr(497)
                 If .CB信道模式.Items.Count >= 3 Then
                     .CB信道模式.Items(0) = LangStr(495)

@@ -7,8 +7,8 @@
 Module 语言初始化
     ''' <summary>
     ''' Writes IDs 0 to 499 itself, then calls the helpers for 500 to 552, 600 to 694, 700 to 748
-    ''' and 901 to 909. The highest index written is 909, so LS must already exist with bounds of at
-    ''' least (2, 909). If LS is Nothing, the first write throws NullReferenceException. If it is
+    ''' and 901 to 909, and Lang1800 the few texts above them. The highest index written is 1900, so LS
+    ''' must already exist with bounds of at least (2, 1900). If LS is Nothing, the first write throws NullReferenceException. If it is
     ''' too small, the first write past its end throws IndexOutOfRangeException, and every entry
     ''' after that point stays unfilled. Each (row, ID) pair is written only once, so the order of
     ''' the blocks does not change the result. IDs that are never assigned, such as 148 or 170, are
@@ -1612,6 +1612,7 @@ Module 语言初始化
         Lang_key()
         Lang_GPS()
         Lang901()
+        Lang1800()
     End Sub
 
     ''' <summary>
@@ -2254,5 +2255,33 @@ Module 语言初始化
         Csetting.LS(0, i) = "开启"
         Csetting.LS(1, i) = "Open"
         Csetting.LS(2, i) = "停止"
+    End Sub
+    ''' <summary>
+    ''' The message box buttons (1352, 1811 to 1823) and the empty emergency system (1900).
+    ''' </summary>
+    Sub Lang1800()
+        Csetting.LS(0, 1352) = "确定"
+        Csetting.LS(1, 1352) = "OK"
+        Csetting.LS(2, 1352) = "확인"
+
+        Csetting.LS(0, 1811) = "否(&N)"
+        Csetting.LS(1, 1811) = "&No"
+        Csetting.LS(2, 1811) = "아니요(&N)"
+
+        Csetting.LS(0, 1812) = "是(&Y)"
+        Csetting.LS(1, 1812) = "&Yes"
+        Csetting.LS(2, 1812) = "예(&Y)"
+
+        Csetting.LS(0, 1813) = "取消(&C)"
+        Csetting.LS(1, 1813) = "&Cancel"
+        Csetting.LS(2, 1813) = "취소(&C)"
+
+        Csetting.LS(0, 1823) = "关闭"
+        Csetting.LS(1, 1823) = "Close"
+        Csetting.LS(2, 1823) = "닫기"
+
+        Csetting.LS(0, 1900) = "无"
+        Csetting.LS(1, 1900) = "None"
+        Csetting.LS(2, 1900) = "없음"
     End Sub
 End Module
