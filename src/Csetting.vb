@@ -156,6 +156,7 @@ Module Csetting
                             Case "korean"
 
                                 LangCode = 2
+                                Langss = "Korean"
 
                             Case "english"
                                 LangCode = 1
@@ -201,7 +202,7 @@ Module Csetting
         AF.LChinese.Visible = BL
     End Sub
 
-    Private Sub OPENMenuitem_click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub OPENMenuitem_click(ByVal sender As Object, ByVal e As EventArgs)
         Dim FileName As String
         FileName = sender.text
         Modelname = FileName
@@ -212,6 +213,7 @@ Module Csetting
         LS(2, 10) = Modelname
         AF.TreeView1.Nodes.Item(0).Text = Modelname
         AF1.TTMcuMode.Text = Modelname '测试模式
+        If ModelListGet(FileName) Then MModel()
         SettingINI_save()
     End Sub
     '----------------------------------------------------------------------------------------------

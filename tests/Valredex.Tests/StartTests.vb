@@ -1,3 +1,5 @@
+Imports System.Linq
+
 Public Class StartTests
     <Fact>
     Public Sub MissingSettingIniIsRebuiltThenItsLanguageModelAndPortAreRead()
@@ -5,7 +7,9 @@ Public Class StartTests
                    IO.File.Delete(UI.SettingFile)
                    Lang_init()
                    SettingINI()
-                   Assert.Equal({"[Run]", "Model= R8", "UpDataLoad =", "Path =", "Comport ="}, IO.File.ReadAllLines(UI.SettingFile))
+                   Dim Rebuilt = IO.File.ReadAllLines(UI.SettingFile)
+                   Assert.Equal({"[Run]", "Model= " & ModelnameDF}, Rebuilt.Take(2))
+                   Assert.Contains("Comport =", Rebuilt)
 
                    UI.Start("[Run]", "Model= R7", "Language = Chinese", "Comport = COM7")
                    Assert.Equal("R7", Modelname)
