@@ -47,6 +47,61 @@ Public Class AF
         AFAbout.ShowDialog()
     End Sub
 
+    Private Sub TreeView1_NodeMouseClick(sender As Object, e As TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        PageOpen(e.Node)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the node's page inside the main window; a page with setup code is first refilled
+    ''' from the data blocks.
+    ''' </summary>
+    Public Sub PageOpen(Node As TreeNode)
+        Dim F As Form
+        Select Case Node.Name
+            Case "NodeBasic" : F = AF1
+            Case "NodeGeneralSettings"
+                SET_AF2A(ModelType)
+                AF2setup()
+                F = AF2A
+            Case "NodeTones" : F = AF4
+            Case "NodeButton"
+                AF3setup()
+                Lang_AF3按键()
+                F = AF3
+            Case "NodeZone" : F = AFE0区域
+            Case "NodeScan" : F = AFE1扫描
+            Case "NodeAnalogChannel" : F = AFCA
+            Case "NodeDigitalChannel" : F = AF6数字信道1
+            Case "NodeDigitalSettings" : F = AFA
+            Case "NodeDigitalContacts" : F = AFE4联系人
+            Case "NodeRxGroupList" : F = AFE5接收组
+            Case "NodeVoiceEncryption" : F = AFE7加密
+            Case "NodeMessage"
+                AFmessageDGV_init()
+                AFML_BNset()
+                F = AFML
+            Case "NodeDigitalEmergency" : F = AF5
+            Case "NodeRecord" : F = AFREC
+            Case Else : Return
+        End Select
+        F.MdiParent = Me
+        F.WindowState = FormWindowState.Maximized
+        F.Show()
+        F.BringToFront()
+    End Sub
+
+    Private Sub CloseOTHERMenuItem_Click(sender As Object, e As EventArgs) Handles CloseOTHERMenuItem.Click
+        For Each F As Form In MdiChildren
+            If F IsNot ActiveMdiChild Then F.Hide()
+        Next
+    End Sub
+
+    Private Sub Close4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Close4ToolStripMenuItem.Click
+        For Each F As Form In MdiChildren
+            F.Hide()
+        Next
+    End Sub
+
     ''' <summary>
     ''' Translates the main window and every page into LangCode.
     ''' </summary>

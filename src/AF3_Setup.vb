@@ -90,7 +90,7 @@ Module AF3_Setup
                         If a1 <> &HD Then WW02(JP2SK2S) = &HD
                 End Select
                 BNselect(.CB短按SK2, JP2SK2S, BSK2S, DFK2S)
-                BNselect(.CB长按SK2, JP2SK2L, BSK2L, DFK2S)
+                BNselect(.CB长按SK2, JP2SK2L, BSK2L, DFK2L)
                 '-------------------------------------------------R8特殊按键--------------------------------------------------------
                 If WorkTK = True Then
                     a1 = WW02(106)

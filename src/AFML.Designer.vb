@@ -37,6 +37,7 @@ Partial Class AFML
         '
         'Column0
         '
+        Me.Column0.HeaderText = "No."
         Me.Column0.Name = "Column0"
         Me.Column0.Width = 50
         '

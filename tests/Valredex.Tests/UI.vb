@@ -50,10 +50,14 @@ Module UI
     End Property
 
     ''' <summary>
-    ''' Starts the program as AF's Load does, from a Setting.ini with these lines.
+    ''' Shows the main window, or reruns its Load, from a Setting.ini with these lines.
     ''' </summary>
     Public Sub Start(ParamArray Lines() As String)
         IO.File.WriteAllLines(SettingFile, Lines)
+        If Not Forms.AF.Visible Then
+            Forms.AF.Show()
+            Return
+        End If
         Dim Load = GetType(Valredex.AF).GetMethod("AF_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Load.Invoke(Forms.AF, {Forms.AF, EventArgs.Empty})
     End Sub
