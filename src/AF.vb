@@ -102,6 +102,29 @@ Public Class AF
         Next
     End Sub
 
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click, SaveToolStripButton.Click
+        Using D As New SaveFileDialog
+            D.Filter = "*.dat|*.dat"
+            D.FileName = Modelname & ".dat"
+            D.InitialDirectory = If(IO.Directory.Exists(Filepath), Filepath, Application.StartupPath)
+            If D.ShowDialog() = DialogResult.OK Then DataSave(D.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Writes the radio's data to F as WWxxToFILE lays it out, and keeps its folder as Path; a
+    ''' failure is told in the program's message box.
+    ''' </summary>
+    Public Sub DataSave(F As String)
+        Dim L As Integer
+        If WWxxToFILE(L) AndAlso FileSave(F, WDAT, L) Then
+            Filepath = IO.Path.GetDirectoryName(F)
+            SettingINI_save()
+        Else
+            FormMsgBox(LangStr(94), 601, LangStr(521))
+        End If
+    End Sub
+
     ''' <summary>
     ''' Translates the main window and every page into LangCode.
     ''' </summary>

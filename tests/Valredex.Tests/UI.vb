@@ -58,6 +58,7 @@ Module UI
             Forms.AF.Show()
             Return
         End If
+        Forms.AF.Close4ToolStripMenuItem.PerformClick()
         Dim Load = GetType(Valredex.AF).GetMethod("AF_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Load.Invoke(Forms.AF, {Forms.AF, EventArgs.Empty})
     End Sub
