@@ -306,7 +306,7 @@ Partial Class AFREC
         '
         Me.CB呼叫类型.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB呼叫类型.FormattingEnabled = True
-        Me.CB呼叫类型.Items.AddRange(New Object() {"ALL", "个呼", "组呼", "全呼"})
+        Me.CB呼叫类型.Items.AddRange(New Object() {"ALL", "个呼", "组呼", "全呼", "不完整"})
         Me.CB呼叫类型.Location = New System.Drawing.Point(543, 34)
         Me.CB呼叫类型.Name = "CB呼叫类型"
         Me.CB呼叫类型.Size = New System.Drawing.Size(98, 20)

@@ -207,7 +207,7 @@ Module D_Lang
                         ' Text 118 is the default, so any value outside 0 to 2 shows the same text
                         ' as 1.
                         LL = LangStr(118)
-                        Select Case REClist(8, II)
+                        Select Case REClist(9, II)
                             Case 0
                                 LL = LangStr(117)
                             Case 1

@@ -62,4 +62,23 @@ Module UI
         Dim Load = GetType(Valredex.AF).GetMethod("AF_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Load.Invoke(Forms.AF, {Forms.AF, EventArgs.Empty})
     End Sub
+    Public ReadOnly Told As New List(Of String)
+    Private Closer As System.Windows.Forms.Timer
+
+    ''' <summary>
+    ''' Answers the program's message boxes from now on: each one shown is noted in Told and
+    ''' closed.
+    ''' </summary>
+    Public Sub AnswerMessages()
+        Told.Clear()
+        If Closer IsNot Nothing Then Return
+        Closer = New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    If Forms.AFmsg.Visible Then
+                                        Told.Add(Forms.AFmsg.Label1.Text)
+                                        Forms.AFmsg.Close()
+                                    End If
+                                End Sub
+        Closer.Start()
+    End Sub
 End Module

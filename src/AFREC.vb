@@ -1,0 +1,93 @@
+Public Class AFREC
+
+    Private Sub BNopenfile_Click(sender As Object, e As EventArgs) Handles BNopenfile.Click
+        If OFD.ShowDialog() = DialogResult.OK Then RecOpen(OFD.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Loads a recordings file into RECC and lists its records.
+    ''' </summary>
+    Public Sub RecOpen(F As String)
+        Dim D() As Byte = IO.File.ReadAllBytes(F)
+        D.CopyTo(RECC, 0)
+        RECnn = D.Length
+        RecFind()
+    End Sub
+
+    ''' <summary>
+    ''' Finds the records of the RECnn bytes in RECC and builds the list, the sort lists and the
+    ''' grid; no record is told in the program's message box.
+    ''' </summary>
+    Public Sub RecFind()
+        FileToRECJJ(False)
+        If LN录音条数RR > 0 Then
+            RECCtoOBJinit(LN录音条数RR)
+            BNSortPlay.Enabled = True
+        Else
+            FormMsgBox(LangStr(724), 601, LangStr(745))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ALL shows every record; unticked, the sort panel picks them.
+    ''' </summary>
+    Private Sub CKALL_CheckedChanged(sender As Object, e As EventArgs) Handles CKALL.CheckedChanged
+        If Forminit Then Exit Sub
+        PanelSort.Enabled = Not CKALL.Checked
+        BNsortALL.Enabled = Not CKALL.Checked
+        If CKALL.Checked Then
+            RSortSP.Clear()
+            RSortSP.AddRange(RSortDP)
+            DGVSort_init(RSortSP.Count)
+        Else
+            RECSortEnable()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the records between the start and end dates that match each chosen list; index 0 of
+    ''' a list is all.
+    ''' </summary>
+    Private Sub BNsortALL_Click(sender As Object, e As EventArgs) Handles BNsortALL.Click
+        RSortSP.Clear()
+        For J As Integer = CBDateStart.SelectedIndex To CBDateStop.SelectedIndex
+            Dim I As Integer = RSortDP(J)
+            If CBSortCH.SelectedIndex > 0 AndAlso REClist(7, I) <> RSortCH(CBSortCH.SelectedIndex - 1) Then Continue For
+            If CBSRCID.SelectedIndex > 0 AndAlso REClist(2, I) <> RSortSrcID(CBSRCID.SelectedIndex - 1) Then Continue For
+            If CBDestID.SelectedIndex > 0 AndAlso REClist(3, I) <> RSortDestID(CBDestID.SelectedIndex - 1) Then Continue For
+            If CBFlags.SelectedIndex > 0 AndAlso REClist(8, I) <> {"", "9", "1"}(CBFlags.SelectedIndex) Then Continue For
+            If CB呼叫类型.SelectedIndex > 0 AndAlso REClist(9, I) <> CStr(CB呼叫类型.SelectedIndex - 1) Then Continue For
+            RSortSP.Add(I)
+        Next
+        DGVSort_init(RSortSP.Count)
+    End Sub
+
+    Private Sub BNSaveFile_Click(sender As Object, e As EventArgs) Handles BNSaveFile.Click
+        If SFD.ShowDialog() = DialogResult.OK Then SaveSortListToFile(SFD.FileName)
+    End Sub
+
+    Private Sub BNDelAll_Click(sender As Object, e As EventArgs) Handles BNDelAll.Click
+        RECnn = 0
+        LN录音条数RR = 0
+        Array.Clear(RCJJ, 0, RCJJ.Length)
+        Array.Clear(REClist, 0, REClist.Length)
+        RECListDP.Clear()
+        RSortDate.Clear()
+        RSortCH.Clear()
+        RSortSrcID.Clear()
+        RSortDestID.Clear()
+        RSortDP.Clear()
+        RSortSP.Clear()
+        DGV.Rows.Clear()
+        BNSortPlay.Enabled = False
+        BNPlay.Enabled = False
+        BNSaveFile.Enabled = False
+        BNDelAll.Enabled = False
+        FormMsgBox(LangStr(724), 601, LangStr(746))
+    End Sub
+
+    Private Sub CKLog_CheckedChanged(sender As Object, e As EventArgs) Handles CKLog.CheckedChanged
+        BLListRECsave = CKLog.Checked
+        BLLog = CKLog.Checked
+    End Sub
+End Class
