@@ -90,4 +90,46 @@ Public Class AFREC
         BLListRECsave = CKLog.Checked
         BLLog = CKLog.Checked
     End Sub
+    ''' <summary>
+    ''' Decodes the selected row's recording into its PCM file and plays it.
+    ''' </summary>
+    Private Sub BNSortPlay_Click(sender As Object, e As EventArgs) Handles BNSortPlay.Click
+        If DGV.CurrentRow Is Nothing Then Exit Sub
+        Dim Z As Integer = DGV.CurrentRow.Index
+        Dim J As Integer = RSortSP(Z)
+        LBNo.Text = CStr(Z + 1)
+        IO.Directory.CreateDirectory(Application.StartupPath & "\PCM")
+        If DataToFilePCM(Z, J, REClist(16, J)) Then
+            WAV_Play(REClist(16, J), 8000, 16, 1)
+            AddHandler Player.PlaybackStopped, AddressOf Player_PlaybackStopped
+        End If
+    End Sub
+
+    Private Sub BNSortPlaystop_Click(sender As Object, e As EventArgs) Handles BNSortPlaystop.Click
+        If Player Is Nothing Then Exit Sub
+        If Player.PlaybackState = NAudio.Wave.PlaybackState.Playing Then
+            Player.Pause()
+        Else
+            Player.Play()
+        End If
+    End Sub
+
+    Private Sub BNsortStop_Click(sender As Object, e As EventArgs) Handles BNsortStop.Click
+        Player?.Stop()
+    End Sub
+
+    Private Sub TBVolumn_ValueChanged(sender As Object, e As EventArgs) Handles TBVolumn.ValueChanged
+        CurrentVolume = TBVolumn.Value / TBVolumn.Maximum
+        If Player IsNot Nothing Then Player.Volume = CurrentVolume
+    End Sub
+
+    ''' <summary>
+    ''' The played position in milliseconds, the unit of TBPG.Maximum.
+    ''' </summary>
+    Private Sub TmrPositionUpdate_Tick(sender As Object, e As EventArgs) Handles TmrPositionUpdate.Tick
+        If Player Is Nothing Then Exit Sub
+        Dim Ms As Integer = CInt(Math.Min(Player.GetPosition() * 1000 \ PCMStream.WaveFormat.AverageBytesPerSecond, TBPG.Maximum))
+        TBPG.Value = Ms
+        lblCurrentTime.Text = TimeSpan.FromMilliseconds(Ms).ToString("mm\:ss\.ff")
+    End Sub
 End Class

@@ -382,6 +382,10 @@ Module DRec
             Player = Nothing
         Catch ex As Exception
         End Try
+        AFREC.TmrPositionUpdate.Enabled = False
+        AFREC.BNSortPlay.Enabled = True
+        AFREC.BNSortPlaystop.Enabled = False
+        AFREC.BNsortStop.Enabled = False
     End Sub
 
     Public Sub WAVcreat(档名 As String, 采样率 As Integer, 声道数 As Integer, 位深度 As Integer, 频率 As Integer, 时长 As Integer, 音量 As Integer)
