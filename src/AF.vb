@@ -81,7 +81,9 @@ Public Class AF
                 AFML_BNset()
                 F = AFML
             Case "NodeDigitalEmergency" : F = AF5
-            Case "NodeRecord" : F = AFREC
+            Case "NodeRecord"
+                AFREC.ComListInit()
+                F = AFREC
             Case Else : Return
         End Select
         F.MdiParent = Me

@@ -15,16 +15,64 @@ Public Class AFREC
     End Sub
 
     ''' <summary>
-    ''' Finds the records of the RECnn bytes in RECC and builds the list, the sort lists and the
-    ''' grid; no record is told in the program's message box.
+    ''' Finds the records of the RECnn bytes in RECC and lists them.
     ''' </summary>
     Public Sub RecFind()
         FileToRECJJ(False)
-        If LN录音条数RR > 0 Then
-            RECCtoOBJinit(LN录音条数RR)
+        RecShow(LN录音条数RR)
+    End Sub
+
+    ''' <summary>
+    ''' Builds the list, the sort lists and the grid of the N records found; no record is told in
+    ''' the program's message box.
+    ''' </summary>
+    Public Sub RecShow(N As Integer)
+        If N > 0 Then
+            RECCtoOBJinit(N)
             BNSortPlay.Enabled = True
         Else
             FormMsgBox(LangStr(724), 601, LangStr(745))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The machine's serial ports, with Setting.ini's Comport first.
+    ''' </summary>
+    Public Sub ComListInit()
+        Dim N As Integer = If(ComportINI = "", 0, 1)
+        For Each S As String In IO.Ports.SerialPort.GetPortNames()
+            If S <> ComportINI AndAlso N <= UBound(Com可用清单) Then
+                Com可用清单(N) = S
+                N += 1
+            End If
+        Next
+        CBcomlist.Items.Clear()
+        For I As Integer = 0 To N - 1
+            CBcomlist.Items.Add(Com可用清单(I))
+        Next
+        If N > 0 Then CBcomlist.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Downloads the radio's recordings over the chosen port and lists them.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim OK As Boolean
+        Try
+            AF.SerialPort1.PortName = CBcomlist.Text
+            AF.SerialPort1.Open()
+        Catch ex As Exception
+            FormMsgBox(LangStr(724), 601, LangStr(741))
+            Exit Sub
+        End Try
+        AFRECpg.Show()
+        OK = SendRECData22({1, &H51, 3, 0, 0, 0, 0, 4}, 0, 0, 1, "", LangStr(733), BLLog)
+        AF.SerialPort1.Close()
+        AFRECpg.Hide()
+        If OK Then
+            RecShow(RECJJn)
+        Else
+            FormMsgBox(LangStr(724), 601, LangStr(741))
         End If
     End Sub
 

@@ -432,7 +432,7 @@ Module DRec2
                             RCJJ(L, 2) = L5
                             RCJJ(L, 3) = I + L3 * 360
                             RCJJ(L, 4) = Lc2 + 72
-                            RCJJ(L, 5) = L2 \ 7 * 360
+                            RCJJ(L, 5) = (L2 \ 7) * 360
                             RCJJ(L, 6) = Lc2
 
                             '解码后总字节数量

@@ -5,3 +5,4 @@ cd "$(dirname "$0")"
 mkdir -p lib
 gcc -shared -fPIC -o lib/libmbeDecodeLib.so mbeDecodeLib.c -lm
 gcc -shared -fPIC -o lib/libwinmm.so winmm.c
+gcc -shared -fPIC -o lib/libptyshim.so ptyshim.c -ldl
