@@ -1,3 +1,5 @@
+Imports System.Linq
+
 Public Class MenuTests
     <Fact>
     Public Sub LanguageItemsRetranslateEveryWindowAndAreKeptInSettingIni()
@@ -8,7 +10,9 @@ Public Class MenuTests
                    Assert.Equal("文件", UI.Forms.AF.FileMenu.Text)
                    Assert.Equal("基本信息", UI.Forms.AF.TreeView1.Nodes(0).Nodes(0).Text)
                    Assert.Equal(LS(0, 76), UI.Forms.AF2A.CK单独工作.Text)
-                   Assert.Contains("Language = Chinese", IO.File.ReadAllLines(UI.SettingFile))
+                   Dim Saved = IO.File.ReadAllLines(UI.SettingFile)
+                   Assert.Equal({"[Run]", "Model= R8", "Language = Chinese", "UpDataLoad = "}, Saved.Take(4))
+                   Assert.Equal(6, Saved.Length)
 
                    UI.Forms.AF.L韩文.PerformClick()
                    Assert.Equal("파일", UI.Forms.AF.FileMenu.Text)

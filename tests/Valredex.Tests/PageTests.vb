@@ -14,9 +14,16 @@ Public Class PageTests
                    WW02(94) = &H52
                    WW02(24) = 2
                    Text.Encoding.ASCII.GetBytes("1234").CopyTo(WW02, 44)
+                   WW05(786) = 0
+                   WW0A(19) = 250
+                   WW0A(21) = 37
                    UI.Forms.AF.PageOpen(Node("NodeGeneralSettings"))
                    With UI.Forms.AF2A
                        Assert.True(.Visible)
+                       Assert.Equal({59, 240, 35}, {WW05(786), WW0A(19), WW0A(21)})
+                       Assert.Equal(59, .UP单独工作预警时间.Value)
+                       Assert.Equal(240, .UP倒放预警时间.Value)
+                       Assert.Equal(5, .CB倒放启动角度.SelectedIndex)
                        Assert.Equal(9, .CB静噪电平级别.SelectedIndex)
                        Assert.Equal(9, WW02(84))
                        Assert.Equal(2, .CB省电模式.SelectedIndex)
@@ -75,7 +82,7 @@ Public Class PageTests
                    WW02(JP2SK1S) = &HD
                    WW02(JP2SK1L) = 0
                    WW02(JP2SK2S) = 0
-                   WW02(JP2SK2L) = &HC
+                   WW02(JP2SK2L) = &H99
                    E4num = 2 : E4P(0) = 1 : E4P(1) = 2 : E4TY(1) = 0 : E4TY(2) = 2
                    E4Namebuf(1) = "Alice" : E4Namebuf(2) = "Group"
                    EMLnum = 1 : EMLP(0) = 0 : EMLNamebuf(0) = "Hello"
@@ -84,7 +91,8 @@ Public Class PageTests
                    WWKL(20) = 1 : WWKL(21) = 9 : WWKL(22) = 3 : WWKL(23) = 0
                    UI.Forms.AF.PageOpen(Node("NodeButton"))
                    Assert.Equal(&HC, WW02(JP2SK1L))
-                   Assert.Equal(&HD, WW02(JP2SK2S))
+                   Assert.Equal(2, UI.Forms.AF3.CB长按SK2.SelectedIndex)
+                   Assert.Equal(BSK2L(2), WW02(JP2SK2L))
                    Assert.Equal(LS(1, 612), UI.Forms.AF3.CB长按SK1.Text)
                    With UI.Forms.AF3.DGV
                        Assert.Equal({"1", LS(1, 165), "Alice", LS(1, 168), "Hello"}, .Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(C) CStr(C.Value)))
