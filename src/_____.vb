@@ -1604,8 +1604,8 @@ Module 语言初始化
         Csetting.LS(1, 499) = "Digital Mic Auto Gain"
         Csetting.LS(2, 499) = "Digital Mic Auto Gain"
 
-        ' The four helpers fill ranges that do not overlap: 500 to 552, 600 to 694, 700 to 748 and
-        ' 901 to 909. Their order here does not matter. What matters is that they run after LS
+        ' The helpers fill ranges that do not overlap: 500 to 552, 600 to 694, 700 to 748, 901 to
+        ' 909 and a few from 1352 to 1900. Their order here does not matter. What matters is that they run after LS
         ' exists at full size, which holds because they are reached only after the writes above
         ' succeed.
         Lang_message()
