@@ -493,7 +493,7 @@ Module DRec
         If T0 <> 0 Then S &= "  [" & CStr(My.Computer.Clock.TickCount - T0) & " ms]"
         AFREC.ListREC.Items.Add(S)
         AFREC.ListREC.SelectedIndex = AFREC.ListREC.Items.Count - 1
-        If BLListRECsave Then DSTFF(True, BLrun, S, 0)
+        DSTFF(BLListRECsave, BLrun, S, 0)
     End Sub
 
 End Module
