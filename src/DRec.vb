@@ -356,6 +356,8 @@ Module DRec
         Dim FS As New FileStream(PH, FileMode.Open, FileAccess.Read) '文件流   
         PCMStream = New RawSourceWaveStream(FS, Format)
         Player = New WaveOutEvent()
+        ' RawSourceWaveStream leaves its stream open, so the file is closed when playback stops.
+        AddHandler Player.PlaybackStopped, Sub() FS.Dispose()
         Player.Init(PCMStream)
         Player.Volume = CSng(Adim.CurrentVolume)
         ' The progress bar maximum is in milliseconds, so the position timer must set values in

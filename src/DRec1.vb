@@ -362,7 +362,7 @@ Module DRec1
                             RCJJ(L, 0) = I          '有效REC开始位置
                             RCJJ(L, 1) = N1W        '有效REC行数
                             RCJJ(L, 2) = N2W        '有效REC字节数
-                            RCJJ(L, 3) = I + N1W * 360  '数据区开始位置
+                            RCJJ(L, 3) = I + N1W * 360  '末块位置(不含72字节台头)
                             RCJJ(L, 4) = N3 + L1
                             RCJJ(L, 5) = (N1 \ 7) * 360
                             RCJJ(L, 6) = N3
@@ -416,7 +416,7 @@ Module DRec1
                     RCJJ(LP, 0) = N         '有效REC开始位置
                     RCJJ(LP, 1) = N1W       '有效REC行数
                     RCJJ(LP, 2) = N2W       '有效REC字节数
-                    RCJJ(LP, 3) = N + N1W * 360  '数据区开始位置
+                    RCJJ(LP, 3) = N + N1W * 360  '末块位置(不含72字节台头)
                     RCJJ(LP, 4) = N3 + L1
                     RCJJ(LP, 5) = (N1 \ 7) * 360
                     RECJN(LP) = N1W * 350 + N2W - 2

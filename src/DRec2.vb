@@ -41,9 +41,9 @@ Module DRec2
 
         L = Adim.RCJJ(Lnp, 2)
         If L > 0 Then
-            ' The partial last block also skips 7 bytes; L-2 bytes are taken, the count stored in
-            ' RECJN.
-            BLStart = Adim.RCJJ(Lnp, 3) + 7
+            ' The partial last block lies past the 72-byte header and the full blocks, and also
+            ' skips 7 bytes; L-2 bytes are taken, the count stored in RECJN.
+            BLStart = Adim.RCJJ(Lnp, 3) + d8 + 7
             For J = 0 To L - 3
                 jn.Add(CByte(Adim.RECC(BLStart + J)))
                 ljj = ljj + 1
@@ -140,7 +140,7 @@ Module DRec2
 
         L = Adim.RCJJ(Lnp, 2)
         If L > 0 Then
-            BLStart = Adim.RCJJ(Lnp, 3) + 7
+            BLStart = Adim.RCJJ(Lnp, 3) + d8 + 7
             For J = 0 To L - 1
                 jn.Add(CByte(Adim.RECC(BLStart + J)))
                 ljj = ljj + 1
@@ -423,7 +423,7 @@ Module DRec2
                             '    各行LST记录:
                             '    [lj,0]=BL起始位置，
                             '    [lj,1]=L3 (完整的块数) ,[lj,2]=L5 (剩余的字节数量)
-                            '    [lj,3]=BL+L3*360 (开始的字节位置)
+                            '    [lj,3]=BL+L3*360 (末块位置,不含72字节台头)
                             '    [lj,4]=LC2总字节数(依据L+L2字节数量)
                             '    [lj,5]= L2/7*360
                             '    [lj,6]=Lc2不含开头的72字节数

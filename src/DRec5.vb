@@ -181,7 +181,7 @@ Module DRec5
                             RCJJ(L, 0) = I  '起始p
                             RCJJ(L, 1) = N  'N计算算法N=录音数据长度\350
                             RCJJ(L, 2) = M  'M计算 M = 录音数据长度 % 350
-                            RCJJ(L, 3) = I + (N * 360) '录音数据起始p
+                            RCJJ(L, 3) = I + (N * 360) '末块位置(不含72字节台头)
                             RCJJ(L, 4) = TJJj + 72 '录音数据范围字节长度
                             RCJJ(L, 5) = (JJDD \ 7) * 360
                             RCJJ(L, 6) = TJJj

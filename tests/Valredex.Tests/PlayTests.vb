@@ -1,12 +1,25 @@
 Imports System.Linq
 
 Public Class PlayTests
-    Private Shared Sub OpenTwo()
+    Private Shared Sub OpenTwo(First As Byte(), Second As Byte())
         UI.Start("[Run]", "Model= R8", "Language = English", "Comport =")
         UI.Forms.AF.PageOpen(UI.Forms.AF.TreeView1.Nodes.Find("NodeRecord", True)(0))
-        Dim R As New List(Of Byte)(RecFile.Record(#2026-05-01 08:00:00#, "Alpha", 7, 8, 9, 1, 700))
-        R.AddRange(RecFile.Record(#2026-05-02 08:00:00#, "Bravo", 7, 9, 1, 1, 420, 77))
-        UI.Forms.AFREC.RecOpen(RecFile.TempFile("two.rec", R.ToArray()))
+        UI.Forms.AFREC.RecOpen(RecFile.TempFile("two.rec", First.Concat(Second).ToArray()))
+    End Sub
+
+    Private Shared Sub OpenTwo()
+        OpenTwo(RecFile.Record(#2026-05-01 08:00:00#, "Alpha", 7, 8, 9, 1, 700),
+                RecFile.Record(#2026-05-02 08:00:00#, "Bravo", 7, 9, 1, 1, 420, 77))
+    End Sub
+
+    Private Shared Sub StopAndWait()
+        UI.Forms.AFREC.BNsortStop.PerformClick()
+        For I As Integer = 1 To 100
+            If Player Is Nothing Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+        Assert.Null(Player)
     End Sub
 
     Private Shared Sub PlayRow(Row As Integer)
@@ -21,13 +34,7 @@ Public Class PlayTests
         UI.Run(Sub()
                    OpenTwo()
                    PlayRow(1)
-                   UI.Forms.AFREC.BNsortStop.PerformClick()
-                   For I As Integer = 1 To 100
-                       If Player Is Nothing Then Exit For
-                       Application.DoEvents()
-                       Threading.Thread.Sleep(10)
-                   Next
-                   Assert.Null(Player)
+                   StopAndWait()
                    Dim Second = IO.File.ReadAllBytes(REClist(16, RSortSP(1)))
                    Assert.Equal((420 \ 7) * 320, Second.Length)
 
@@ -51,7 +58,38 @@ Public Class PlayTests
                        Assert.False(.BNsortStop.Enabled)
                        Assert.Equal(2000, .TBPG.Value)
                        Assert.Null(Player)
+
+                       ' The row that played to the end plays again from a rewritten file.
+                       PlayRow(0)
+                       Assert.Equal(First, IO.File.ReadAllBytes(REClist(16, RSortSP(0))))
+                       Assert.NotNull(Player)
+                       Assert.False(.BNSortPlay.Enabled)
+                       StopAndWait()
                    End With
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryFrameDecodesFromTheRecordingsOwnAudioBytes()
+        UI.Run(Sub()
+                   ' 1000 bytes end in a 300-byte block; 140 bytes are a last block alone.
+                   OpenTwo(RecFile.Record(#2026-05-01 08:00:00#, "Alpha", 7, 8, 9, 1, 1000),
+                           RecFile.Record(#2026-05-02 08:00:00#, "Bravo", 7, 9, 1, 1, 140, 77))
+                   For Each R In {(Row:=0, Bytes:=1000, Seed:=1), (Row:=1, Bytes:=140, Seed:=77)}
+                       PlayRow(R.Row)
+                       StopAndWait()
+                       Dim Pcm As New List(Of Byte)
+                       Using D As New MBEDecoder()
+                           For F As Integer = 0 To R.Bytes \ 7 - 1
+                               Dim Samples = D.DecodeFrame(Enumerable.Range(F * 7, 7).
+                                   Select(Function(K) CByte((K * 7 + R.Seed) And &HFF)).ToArray())
+                               Dim B(319) As Byte
+                               Buffer.BlockCopy(Samples, 0, B, 0, 320)
+                               Pcm.AddRange(B)
+                           Next
+                       End Using
+                       Assert.Equal(Pcm.ToArray(), IO.File.ReadAllBytes(REClist(16, RSortSP(R.Row))))
+                   Next
                End Sub)
     End Sub
 
