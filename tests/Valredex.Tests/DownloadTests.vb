@@ -1,12 +1,6 @@
 Imports System.Linq
 
 Public Class DownloadTests
-    Private Shared Sub OpenRecordPage(Port As String)
-        UI.Start("[Run]", "Model= R8", "Language = English", "Comport = " & Port)
-        UI.AnswerMessages()
-        UI.Forms.AF.PageOpen(UI.Forms.AF.TreeView1.Nodes.Find("NodeRecord", True)(0))
-    End Sub
-
     <Fact>
     Public Sub DownloadListsTheRecordingsTheRadioSends()
         UI.Run(Sub()
@@ -31,7 +25,7 @@ Public Class DownloadTests
                                                              End Using
                                                          End Sub)
                        Radio.Start()
-                       OpenRecordPage("COM7")
+                       UI.OpenRecordPage("COM7")
                        Assert.Equal("COM7", UI.Forms.AFREC.CBcomlist.Items(0))
                        UI.Forms.AFREC.Button1.PerformClick()
                        Radio.Join()
@@ -49,7 +43,7 @@ Public Class DownloadTests
     <Fact>
     Public Sub APortThatCannotBeOpenedSaysTheDownloadFailed()
         UI.Run(Sub()
-                   OpenRecordPage("COM99")
+                   UI.OpenRecordPage("COM99")
                    UI.Forms.AFREC.Button1.PerformClick()
                    Assert.Equal({LS(1, 741)}, UI.Told)
                End Sub)

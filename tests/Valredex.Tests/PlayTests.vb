@@ -2,8 +2,7 @@ Imports System.Linq
 
 Public Class PlayTests
     Private Shared Sub OpenTwo(First As Byte(), Second As Byte())
-        UI.Start("[Run]", "Model= R8", "Language = English", "Comport =")
-        UI.Forms.AF.PageOpen(UI.Forms.AF.TreeView1.Nodes.Find("NodeRecord", True)(0))
+        UI.OpenRecordPage()
         UI.Forms.AFREC.RecOpen(RecFile.TempFile("two.rec", First.Concat(Second).ToArray()))
     End Sub
 

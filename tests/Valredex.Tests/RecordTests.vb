@@ -6,9 +6,7 @@ Public Class RecordTests
     End Function
 
     Private Shared Sub OpenThree()
-        UI.Start("[Run]", "Model= R8", "Language = English", "Comport =")
-        UI.AnswerMessages()
-        UI.Forms.AF.PageOpen(UI.Forms.AF.TreeView1.Nodes.Find("NodeRecord", True)(0))
+        UI.OpenRecordPage()
         UI.Forms.AFREC.RecOpen(RecFile.TempFile("three.rec", RecFile.ThreeRecordings()))
     End Sub
 

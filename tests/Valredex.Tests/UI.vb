@@ -62,6 +62,17 @@ Module UI
         Dim Load = GetType(Valredex.AF).GetMethod("AF_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Load.Invoke(Forms.AF, {Forms.AF, EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' Starts in English as R8 with this Comport, answers the message boxes, and opens the Record
+    ''' page.
+    ''' </summary>
+    Public Sub OpenRecordPage(Optional Port As String = "")
+        Start("[Run]", "Model= R8", "Language = English", "Comport = " & Port)
+        AnswerMessages()
+        Forms.AF.PageOpen(Forms.AF.TreeView1.Nodes.Find("NodeRecord", True)(0))
+    End Sub
+
     Public ReadOnly Told As New List(Of String)
     Private Closer As System.Windows.Forms.Timer
 
