@@ -169,7 +169,7 @@ Module AF3_Setup
                         ' positions. If there is no match, it is set to 1 and the first contact is
                         ' shown.
                         If K1 <= E4num Then
-                            For K0 = 0 To E4num - 1
+                            For K0 = 0 To .LT呼叫.Items.Count - 1
                                 If K1 = OKClist(K0) Then
                                     s1 = .LT呼叫.Items(K0)
                                     Exit For

@@ -100,6 +100,7 @@ Module AdSet
                 WorkGPS = False
                 WorkBT = False
                 WorkTK = False
+                WorkModelItem = False
                 Work扰频 = True
                 Work压扩 = True
             Case "D9"
@@ -116,12 +117,12 @@ Module AdSet
                 WorkGPS = False
                 WorkBT = False
                 WorkTK = False
+                WorkModelItem = False
                 Work扰频 = True
                 Work压扩 = True
         End Select
 
-        ' D5 and D9 never assign WorkModelItem, so for them the menu follows the value left from
-        ' the last model.
+        ' D5 and D9 have no entry in the model menu, so for them it is hidden.
         AF.ModelMenuitem.Visible = WorkModelItem
         If WorkModelItem Then
             ' This also sets the tree's root text, so it must run before SET_TreeViewText, which

@@ -97,7 +97,7 @@ Module DRec
         FindEndp = False
         Dim A As Integer
         A = I + JJ
-        If (A <= Endp) Then
+        If (A > Endp) Then
             Exit Function
         End If
 
@@ -144,8 +144,9 @@ Module DRec
         D(26) = &H0
         D(27) = &H0
 
+        ' Byte rate 16000 (80 3E): 8000 samples of 2 bytes each second.
         D(28) = &H80
-        D(29) = &H2E
+        D(29) = &H3E
         D(30) = &H0
         D(31) = &H0
 
@@ -191,16 +192,16 @@ Module DRec
         N = RCJJ(Z, 1)
         M = RCJJ(Z, 2)
         Dim B2 As Object = 0
-        ' Each full block takes 360 bytes in RECC, and its audio starts 7 bytes in. Audio lands
-        ' after the header at 44 + KM*350. For KM=2 the source is JJ1+727 and the destination is
-        ' 744.
+        ' Each full block takes 360 bytes in RECC, and its audio starts 7 bytes in, as in the
+        ' partial last block. Audio lands after the header at 44 + KM*350. For KM=2 the source is
+        ' JJ1+727 and the destination is 744.
         For KM = 0 To N - 1
             P = JJ1 + KM * 360 + 7
             For JJn = 0 To 350
                 D(44 + (KM * 350) + JJn) = RECC(P + JJn)
             Next
         Next
-        P = JJ1 + (N * 360)
+        P = JJ1 + (N * 360) + 7
         If (M > 0) Then
             For JJn = 0 To M - 2
                 D(B + N * 350 + JJn) = RECC(P + JJn)
@@ -216,7 +217,8 @@ Module DRec
         Dim LL As String = SSRECLength(JJn + 45)
         ' The ID bytes are printed most significant first, in the same order as SSRECID.
         Dim IDss As String = HEXss(RECC(JJn + 52)) + HEXss(RECC(JJn + 51)) + HEXss(RECC(JJn + 50)) + HEXss(RECC(JJn + 49))
-        P = P + 1
+        ' From here P counts the SetLang lines, the first at 0.
+        P = 0
         SetLang(P) = "录音列表别名= " + NAMESS
         P = P + 1
         SetLang(P) = "       日期= " + DDD
@@ -442,6 +444,7 @@ Module DRec
         Dim B As Byte
         Dim P, J, K As Integer
         N = RSortSP.Count
+        Runcode = True
         Try
             Using fs As New FileStream(FilepathREC, FileMode.Create, FileAccess.Write)
                 Using writer As New BinaryWriter(fs)
@@ -460,8 +463,6 @@ Module DRec
                 End Using
             End Using
         Catch ex As Exception '其它情况
-            ' Runcode is set only on failure, so the return value on success is whatever Runcode
-            ' held before.
             Runcode = False
             DSTFFREC(BLLog, True, "Error:SaveSortListToFile", 0)
         End Try
@@ -469,6 +470,7 @@ Module DRec
     End Function
 
     Public Function SaveToRec(FilepathREC) As Boolean
+        Runcode = True
         Try
             Using fs As New FileStream(FilepathREC, FileMode.Create, FileAccess.Write)
                 Using writer As New BinaryWriter(fs)

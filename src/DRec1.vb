@@ -46,14 +46,14 @@ Module DRec1
 
         For Nn As Integer = 0 To NXN - 1
             ' Each data row is 360 bytes: a 7-byte prefix, then payload packed into D at a
-            ' 350-byte stride. P is the module-level position and is reused below as the SetLang
-            ' line counter.
+            ' 350-byte stride. P is the module-level position; below it is reset to count the
+            ' SetLang lines.
             P = P1 + Nn * 360 + 7
             For J = 0 To 350
                 D(N0 + Nn * 350 + J) = RECC(P + J)
             Next
         Next
-        P = P1 + NXN * 360
+        P = P1 + NXN * 360 + 7
         If NXX > 0 Then
             For J = 0 To NXX - 2
                 D(N0 + NXN * 350 + J) = RECC(P + J)
@@ -74,7 +74,7 @@ Module DRec1
         ID = HEXss(RECC(I1 + 52)) + HEXss(RECC(I1 + 51)) + HEXss(RECC(I1 + 50)) + HEXss(RECC(I1 + 49))
 
         xmess = "录音列表别名= " + CH
-        P += 1 : SetLang(P) = xmess
+        P = 0 : SetLang(P) = xmess
         xmess = "       日期= " + SSDate
         P += 1 : SetLang(P) = xmess
         xmess = "       时间= " + IDtime
@@ -176,9 +176,8 @@ Module DRec1
         End If
 
         If XX > 0 Then
-            ' After the loop P is the start of the last full line, so adding Bn reaches the
-            ' remainder.
-            P += Bn
+            ' The remainder starts after the X0 full lines.
+            P = X0 * Bn + J
             LogAdd_1S(D, P, P + XX - 1, "")
         End If
 
@@ -197,7 +196,8 @@ Module DRec1
     End Function
     '====================================================================================
     Public Sub RECC_Disp1(D() As Byte, J As Integer, N As Integer, ByRef FSp As Integer, ByRef FS() As String, Bn As Integer)
-        Dim X0, XX As Integer
+        ' A local P, so the caller's line counter, the module's P, is kept.
+        Dim X0, XX, P As Integer
         X0 = N \ Bn
         XX = N Mod Bn
 
@@ -207,7 +207,7 @@ Module DRec1
         Next
 
         If XX > 0 Then
-            P += Bn
+            P = X0 * Bn + J
             LogAdd_1S(D, P, P + XX - 1, "")
         End If
 
@@ -400,7 +400,7 @@ Module DRec1
         N16 = 0 : N16a = 0
         LP = 0
         Dim S4 As String
-        ' Only the second byte (81) is tested here, unlike in Find0151A3.
+        ' A header is found by its 01 51 A3 marker; Find0151A3 also tests the 40 and the 04 at +71.
         For N As Integer = I To EP - L1
             B1 = D(N) : b2 = D(N + 1) : b3 = D(N + 2)
             ' Near the end b4 is not reread and keeps its previous value, which is 0 before any
@@ -408,6 +408,7 @@ Module DRec1
             If N + L1 + 2 < EP Then b4 = D(N + L1 + 1)
             Select Case b2
                 Case 81
+                    If B1 <> 1 Or b3 <> &HA3 Then Continue For
                     N1 = D4intREC(RECC, N + 21)
                     N1W = N1 \ 350
                     N2W = N1 Mod 350

@@ -281,8 +281,6 @@ Module DRec2
                     Select Case RRn
                         Case 0
                             RXG = True
-                        Case RRn1
-                            RXG = True
                         Case Is > 0
                             RXG = False
                         Case Else

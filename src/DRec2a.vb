@@ -246,7 +246,7 @@ fail1:
         '将各参数添加到  录音界面  排序  CB对象中，并设置首选项
         '进入本程序必定有录音
         If N = 0 Then Return
-        Dim SortENABLE As Boolean
+        Dim SortENABLE As Boolean = True
         With AFREC
 
             OBJRSortInit(RSortDate, .CBDateStart, False)    '由于添加CBDateStart.Selectedindex = 0 会产生事件，需要用Forminit 阻遏   
@@ -302,7 +302,7 @@ fail1:
     Public Sub DGVSort_init(nn As Integer)
         Forminit = True   '暂停运行程序
         AFREC.DGV.Rows.Clear()
-        If nn = 0 Then Return
+        If nn = 0 Then Forminit = False : Return
         ' Rows exist before filling, so RECDGVLineAdd is called with BLAdd False.
         AFREC.DGV.Rows.Add(nn)
         Dim I As Integer

@@ -60,12 +60,9 @@ Module DRec5
                     Sleep(1)
 
                     RRn = .BytesToRead
-                    ' Case order matters. A pending count of 0, or one equal to the previous chunk
-                    ' size, counts as idle and is not read.
+                    ' A pending count of 0 counts as idle; any other is read.
                     Select Case (RRn)
                         Case 0
-                            BL = True
-                        Case RRn1
                             BL = True
                         Case Is > 0
                             BL = False
@@ -76,10 +73,10 @@ Module DRec5
                         AFRECpg.Label1.Text = TT2
 
                         Sleep(10)
-                        ' 100 idle polls, each at least 11 ms, end the read with False.
+                        ' 100 idle polls, each at least 11 ms, end the loop; what is left is read
+                        ' below.
                         If (TT2 >= 100) Then
-                            ReadRECData = False
-                            Exit Function
+                            Exit Do
                         End If
                     Else
                         RRn1 = RRn
@@ -201,7 +198,7 @@ Module DRec5
                     JP = I + &H48
                     I = I + 71
                     Continue For
-                Else
+                ElseIf L > 0 Then
                     ' A byte inside the last found record only moves its progress bar forward.
                     If (I < RCJJ(L - 1, 0) + RCJJ(L - 1, 4)) Then
                         Dim JJX As Integer = I - RCJJ(L - 1, 0)

@@ -412,8 +412,8 @@ Module D_Lang
                 .LT呼叫类型.Items(1) = LangStr(168)
             End If
             If .LT呼叫类型1.Items.Count = 2 Then
-                .LT呼叫类型.Items(0) = LangStr(167)
-                .LT呼叫类型.Items(1) = LangStr(168)
+                .LT呼叫类型1.Items(0) = LangStr(167)
+                .LT呼叫类型1.Items(1) = LangStr(168)
             End If
         End With
 

@@ -57,6 +57,8 @@ Module MBEsub
                     End Using
                 End Using
             Catch ex As Exception
+                ' A file that cannot be opened, read or written is the caller's to know of.
+                Throw
             End Try
         End Using
 

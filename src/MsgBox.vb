@@ -33,8 +33,9 @@ Module MsgBox
             .BNcancel.Text = LangStr(1813) '取消(&C) 
             Select Case Style
 
-                ' Keeps only the defaults: centered, no buttons visible.
+                ' Keeps the defaults, centered with no buttons visible, and shows the message.
                 Case 404 '字符参数
+                    .Label1.Text = str
 
 
 
@@ -257,6 +258,7 @@ Module MsgBox
 
                 Case 83  '电话号码唯一
                     .Width = 230
+                    .StartPosition = FormStartPosition.Manual
                     .Button1.Visible = True
                     .Button1.Left = 80
                     .Label1.Top = 25

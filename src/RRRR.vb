@@ -102,8 +102,8 @@ Noe0:
 
             If e1a > UBound(E1M, 2) + 1 Then Return False
 
-            ' Scan's second dimension is checked above to be at least 90, so ii can reach 90.
-            For ii As Integer = 0 To 90
+            ' The entry's 90 bytes, 0 to 89, are copied.
+            For ii As Integer = 0 To 89
 
                 Scan(e1i, ii) = D(P + ii)
 

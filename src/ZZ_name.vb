@@ -70,13 +70,13 @@ Module ZZ_name
             DD(Z, P + I) = DDT0(I)
         Next
         If k < 28 Then
-            DD(Z, k + 1) = 0
-            DD(Z, k + 2) = 0
+            DD(Z, P + k + 1) = 0
+            DD(Z, P + k + 2) = 0
             k = k + 2
         End If
         If k < 31 Then
             For I As Integer = k + 1 To 31
-                DD(Z, I) = 255
+                DD(Z, P + I) = 255
             Next
         End If
     End Sub
@@ -141,15 +141,16 @@ Module ZZ_name
         Dim DTT() As Byte = System.Text.Encoding.Unicode.GetBytes(NS)
         Dim K As Integer = UBound(DTT)
         Dim Kns As Integer = Len(NS)
+        ' The word at P+2 counts the characters, and the name follows it from P+4.
         IntToD(WW, P + 2, Kns)
         Dim i As Integer
         For i = 0 To K
-            WW(P + i) = DTT(i)
+            WW(P + 4 + i) = DTT(i)
         Next
         Try
             If Kns < 256 Then
                 For i = K + 1 To 510
-                    WW(P + i) = 255
+                    WW(P + 4 + i) = 255
                 Next
             End If
         Catch ex As Exception

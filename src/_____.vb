@@ -2254,7 +2254,7 @@ Module 语言初始化
         i = 909
         Csetting.LS(0, i) = "开启"
         Csetting.LS(1, i) = "Open"
-        Csetting.LS(2, i) = "停止"
+        Csetting.LS(2, i) = "开启"
     End Sub
     ''' <summary>
     ''' The message box buttons (1352, 1811 to 1823) and the empty emergency system (1900).

@@ -22,6 +22,10 @@ Public Class RecordTests
                    Assert.Equal({"2026-03-07 090502 0000 01", "Bravo", "1001", "2002", LS(1, 730), LS(1, 119)}, R(1).Skip(1).Take(6))
                    Assert.Equal({"2026-03-08 100000 0000", "Bravo", "1002", "2001", LS(1, 730), LS(1, 117)}, R(2).Skip(1).Take(6))
                    Assert.True(IO.File.Exists(Log) AndAlso New IO.FileInfo(Log).Length > 0)
+                   ' More than one record takes the default sort settings again.
+                   UI.Forms.AFREC.CKTX.Checked = False
+                   UI.Forms.AFREC.RecFind()
+                   Assert.True(UI.Forms.AFREC.CKTX.Checked)
                End Sub)
     End Sub
 
@@ -47,6 +51,10 @@ Public Class RecordTests
                        Assert.Equal({"2026-03-07 090502 0000 01"}, Only(.CB呼叫类型, 3))
                        Assert.Equal({"2026-03-07 090502 0000 01", "2026-03-08 100000 0000"}, Only(.CBDateStart, 1))
                        Assert.Equal({"2026-03-07 090502 0000"}, Only(.CBDateStop, 0))
+                       ' A choice that matches no record empties the list; ALL still answers.
+                       .CBDestID.SelectedIndex = 2
+                       .BNsortALL.PerformClick()
+                       Assert.Empty(Rows())
                        .CKALL.Checked = True
                        Assert.Equal(3, Rows().Length)
                        Assert.False(.PanelSort.Enabled)
@@ -65,6 +73,7 @@ Public Class RecordTests
                        Dim Shown = Rows()
                        Assert.Equal(2, Shown.Length)
                        Dim F = IO.Path.Combine(IO.Path.GetTempPath(), "src1001.rec")
+                       Assert.False(SaveSortListToFile(IO.Path.GetTempPath()))
                        Assert.True(SaveSortListToFile(F))
                        .RecOpen(F)
                        Assert.Equal(Shown, Rows())
