@@ -312,8 +312,8 @@ Module DRec1
         LN录音条数RR = LPRR
         If BLSave = True Then
             Dim FN As String = Application.StartupPath + "/RunMess.dat"
-            ' Entries 0 to LPRR inclusive are written.
-            FileSave22(FN, RECListSS, 0, LPRR, False)
+            ' LPRR is the count found, so entries 0 to LPRR - 1 are written.
+            FileSave22(FN, RECListSS, 0, LPRR - 1, False)
             Application.DoEvents()
         End If
         Return BL

@@ -48,9 +48,9 @@ Module MBEsub
                                 End If
 
                             Catch ex As Exception
-                                ' Any frame error stops the whole file. Frames already written
-                                ' stay in the output.
-                                Exit While
+                                ' Any frame error stops the whole file and reaches the caller.
+                                ' Frames already written stay in the output.
+                                Throw
                             End Try
 
                         End While

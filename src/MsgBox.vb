@@ -373,10 +373,10 @@ Module MsgBox
             .PanelMSG3.Visible = False
             .PanelMSG4.Visible = False
             .Button1.Visible = False
-            ' Unlike FormMsgBox, this does not reset Button2 or the BNyes, BNno and BNcancel
-            ' texts. They keep the values from the last FormMsgBox call, including a visible
-            ' Button2 after style 625.
+            ' Unlike FormMsgBox, this does not reset the BNyes, BNno and BNcancel texts. They
+            ' keep the values from the last FormMsgBox call.
             .Button1.Top = 70
+            .Button2.Visible = False
 
             Select Case Style
 
