@@ -1,9 +1,9 @@
-Module RRRR
+Module ZoneScanLoad
 
     ''' <summary>
-    ''' Loads up to 16 entries of 68 bytes from D, starting at JJ. LNP is the offset of the entry's
-    ''' index, read as a byte when wn=1 and as a word when wn=2. Any out-of-range index, step count
-    ''' or member value returns False, and entries loaded before it stay in the arrays.
+    ''' Loads up to 16 zone entries of 68 bytes from D, starting at JJ. LNP is the offset of the
+    ''' entry's index, read as a byte when wn=1 and as a word when wn=2. Any out-of-range index,
+    ''' member count or member value returns False, and entries loaded before it stay in the arrays.
     ''' </summary>
     Function ROLDtoE0(D() As Byte, JJ As Integer, LNP As Integer, wn As Integer) As Boolean
 
@@ -27,7 +27,7 @@ Module RRRR
 
             If e0i = &HFFFF Then GoTo Noe0
 
-            ' The step count is at offset 34, and the member words follow from offset 36.
+            ' The member count is at offset 34, and the member words follow from offset 36.
             e0b = Dint(D, P + 34)
 
             If e0b = 0 Or e0b = &HFFFF Then GoTo Noe0 '支架步数为零时，不跳出支架
@@ -74,7 +74,7 @@ Noe0:
 
     Function RoldtoE1(D() As Byte, JJ As Integer, LNP As Integer, wn As Integer) As Boolean
 
-        ' Loads up to 32 axis entries of 90 bytes each. The count is at offset 56 and the member
+        ' Loads up to 32 scan entries of 90 bytes each. The count is at offset 56 and the member
         ' words start at 58.
         Dim e1c, e1a, e1i, e1b, j As Integer
 
