@@ -26,11 +26,11 @@ Module ZZ_name
             .ReadOnly = False
             PS = .Rows.Count
             Dim TS$
-            For ex = 0 To PS - 1
+            For I = 0 To PS - 1
                 Forminit = True
-                TS = Trim(.Rows(ex).Cells(CI).Value)
+                TS = Trim(.Rows(I).Cells(CI).Value)
                 If TS = OLDNS Then
-                    .Rows(ex).Cells(CI).Value = NS
+                    .Rows(I).Cells(CI).Value = NS
                     .RefreshEdit()
                     .Refresh()
                     Application.DoEvents()
