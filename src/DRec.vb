@@ -361,7 +361,7 @@ Module DRec
         ' RawSourceWaveStream leaves its stream open, so the file is closed when playback stops.
         AddHandler Player.PlaybackStopped, Sub() FS.Dispose()
         Player.Init(PCMStream)
-        Player.Volume = CSng(Adim.CurrentVolume)
+        Player.Volume = Adim.CurrentVolume
         ' The progress bar maximum is in milliseconds, so the position timer must set values in
         ' the same unit.
         AFREC.TBPG.Maximum = CInt(PCMStream.TotalTime.TotalMilliseconds)
@@ -404,7 +404,7 @@ Module DRec
 
         ' 生成正弦波（每个声道独立）
         For i = 0 To totalSamples - 1
-            Dim time As Double = i / CDbl(采样率)
+            Dim time As Double = i / 采样率
             Dim value As Double = Math.Sin(2 * Math.PI * 频率 * time)
             Dim sampleValue As Short = CShort(value * 声音幅度)
 

@@ -45,7 +45,7 @@ Module DRec2
             ' skips 7 bytes; L-2 bytes are taken, the count stored in RECJN.
             BLStart = Adim.RCJJ(Lnp, 3) + d8 + 7
             For J = 0 To L - 3
-                jn.Add(CByte(Adim.RECC(BLStart + J)))
+                jn.Add(Adim.RECC(BLStart + J))
                 ljj = ljj + 1
             Next
         End If
@@ -70,7 +70,7 @@ Module DRec2
                 For i = 0 To Num - 1
                     BLStart = i * 7
                     For j = 0 To 6
-                        dataToDecode2(j) = CByte(BY1(BLStart + j))
+                        dataToDecode2(j) = BY1(BLStart + j)
                     Next
 
                     ' DecodeFrame must return at least 160 samples, or BlockCopy throws and the
@@ -142,7 +142,7 @@ Module DRec2
         If L > 0 Then
             BLStart = Adim.RCJJ(Lnp, 3) + d8 + 7
             For J = 0 To L - 1
-                jn.Add(CByte(Adim.RECC(BLStart + J)))
+                jn.Add(Adim.RECC(BLStart + J))
                 ljj = ljj + 1
             Next
         End If
@@ -165,7 +165,7 @@ Module DRec2
                 For i = 0 To Num - 1
                     BLStart = i * 7
                     For j = 0 To 6
-                        dataToDecode2(j) = CByte(BY1(BLStart + j))
+                        dataToDecode2(j) = BY1(BLStart + j)
                     Next
 
                     Dim decodedData2() As Short = decoder2.DecodeFrame(dataToDecode2)
@@ -462,7 +462,7 @@ Module DRec2
                     T1 = RCJJ(L - 1, 0) '本行RECC(i)不是数据头，则计算进度是否OK
                     If I < T1 + RCJJ(L - 1, 4) And I > T1 Then
                         Try
-                            If I - T1 > AFRECpg.PG.Value Then AFRECpg.PG.Value = CInt(I - T1)
+                            If I - T1 > AFRECpg.PG.Value Then AFRECpg.PG.Value = I - T1
                         Catch ex As Exception
                             DSTFFREC(BLLog, True, "Error: I=" & CStr(I) & " ," & CStr(I - T1) & " ,PG.max=" & CStr(AFRECpg.PG.Maximum), 0)
                         End Try

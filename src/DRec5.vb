@@ -169,7 +169,7 @@ Module DRec5
                             ' Audio is stored as N full 350-byte blocks of 360 bytes each, plus a
                             ' remainder M that takes M+10 bytes. JJDD=1000 gives N=2, M=300,
                             ' TJJj=1030, and a total span of 1102 bytes.
-                            N = CInt(JJDD \ 350)
+                            N = JJDD \ 350
                             M = JJDD Mod 350
                             TJJj = (N * 360)
                             If (M > 0) Then
