@@ -191,7 +191,6 @@ Module DRec
         JJ1 = RECJJ(Z)
         N = RCJJ(Z, 1)
         M = RCJJ(Z, 2)
-        Dim B2 As Object = 0
         ' Each full block takes 360 bytes in RECC, and its audio starts 7 bytes in, as in the
         ' partial last block. Audio lands after the header at 44 + KM*350. For KM=2 the source is
         ' JJ1+727 and the destination is 744.

@@ -30,7 +30,6 @@ Module DRec1
         Dim J, I, NJ As Integer
 
         Dim Disp As Boolean = True
-        Dim Bn As Object
         Dim RJJ As Integer
         Dim N0 As Integer
         Dim LenDD, NLinDD, NEndDD As Integer
@@ -42,7 +41,6 @@ Module DRec1
         Dim P1 As Integer = RECJJ(Z)
         Dim NXN As Integer = RCJJ(Z, 1)
         Dim NXX As Integer = RCJJ(Z, 2)
-        Bn = 0
 
         For Nn As Integer = 0 To NXN - 1
             ' Each data row is 360 bytes: a 7-byte prefix, then payload packed into D at a

@@ -401,12 +401,9 @@ Module DRec2
                         ' 0x51 marks a missing recording: it is logged and counted but not added
                         ' to RCJJ.
                         Case &H51
-                            Dim BY1 As Object = Array_string(RECC, I, I + 71)
-                            Dim BY2 As Object = "Error:缺少数据 [" & ZZZZs(CStr(I), 7, " ") & "] " & BY1
-                            RECErrLS.Add(CStr(BY2))
+                            RECErrLS.Add("Error:缺少数据 [" & ZZZZs(CStr(I), 7, " ") & "] " & Array_string(RECC, I, I + 71))
 
-                            BY2 = "Error:缺少数据 --------------"
-                            DSTFFREC(True, True, CStr(BY2), 0)
+                            DSTFFREC(True, True, "Error:缺少数据 --------------", 0)
                             RECNGn = RECNGn + 1
                         Case &H52
                             ' L2 is the audio byte count read from offset 21 of the header.

@@ -19,9 +19,6 @@ Module ZoneScanLoad
 
             P = JJ + j * 68
 
-            Dim Bufferz As Object = Array_string(D, P, P + 68 - 1)
-
-
             If wn = 1 Then e0i = D(P + LNP)
             If wn = 2 Then e0i = Dint(D, P + LNP)
 
